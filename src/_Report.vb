@@ -1,7 +1,8 @@
 Imports System.ComponentModel
 Imports System.Reflection
 
-Public Class _Report
+Namespace 共通
+Public Class ReportConfig
     <System.AttributeUsage(System.AttributeTargets.Class, AllowMultiple:=False, Inherited:=True)> _
     Public Class [表紙Attribute]
         Inherits System.Attribute
@@ -43,7 +44,7 @@ Public Class _Report
     End Class
 
     Public Interface IPrintable
-        Function GetReportSetting() As _Report.ReportSettingBase
+        Function GetReportSetting() As ReportConfig.ReportSettingBase
     End Interface
 
     Public Enum 出力区分
@@ -132,3 +133,4 @@ Public Class _Report
 
 #End Region
 End Class
+End Namespace

@@ -11,14 +11,14 @@ Public Class テンプレート設定
         With 表紙ListBox
             ' Binding fires SelectedValueChanged, so the previews are built once for the first
             ' item before the saved names are applied.
-            .DataSource = _Report.表紙クラス
             .DisplayMember = "Key"
             .ValueMember = "Value"
+            .DataSource = _Report.表紙クラス
         End With
         With 目次ListBox
-            .DataSource = _Report.目次クラス
             .DisplayMember = "Key"
             .ValueMember = "Value"
+            .DataSource = _Report.目次クラス
         End With
 
         表紙Viewer.Toolbar.Visible = False
