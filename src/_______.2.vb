@@ -37,7 +37,7 @@ Public Class 版情報保守画面
         Dim selectedRowIndex = dgv.SelectedCells(0).RowIndex
         ' The new-row line is not a real row, so it is never removed.
         If selectedRowIndex < dgv.NewRowIndex Then
-            dgv.Rows.RemoveAt(selectedRowIndex)
+            DirectCast(dgv.Rows(selectedRowIndex).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
 

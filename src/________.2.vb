@@ -47,7 +47,7 @@ Public Class 除外識別保守画面
         ' The trailing new-row placeholder cannot be removed, so it and anything after it are left
         ' alone.
         If rowIndex < dgv.NewRowIndex Then
-            dgv.Rows.RemoveAt(rowIndex)
+            DirectCast(dgv.Rows(rowIndex).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
 
@@ -70,7 +70,7 @@ Public Class 除外識別保守画面
             If String.IsNullOrEmpty(Convert.ToString(line.Cells(仕様書除外識別文字カラム.Name).Value).Trim) _
             Then
 
-                dgv.Rows.Remove(line)
+                DirectCast(line.DataBoundItem, DataRowView).Delete()
 
                 line.Dispose()
 

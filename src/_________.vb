@@ -34,7 +34,7 @@ Public Class マスタ識別保守画面
         Dim rowIdx = Me.dgv.SelectedCells(0).RowIndex
         ' The new-row placeholder sits at NewRowIndex and cannot be removed.
         If (rowIdx < dgv.NewRowIndex) Then
-            Me.dgv.Rows.RemoveAt(rowIdx)
+            DirectCast(Me.dgv.Rows(rowIdx).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
 
@@ -51,7 +51,7 @@ Public Class マスタ識別保守画面
             For i = (Me.dgv.NewRowIndex - 1) To 0 Step -1
                 Dim dgvr = dgv.Rows(i)
                 If (String.IsNullOrEmpty(Convert.ToString(dgvr.Cells(マスタ識別文字カラム.Name).Value).Trim())) Then
-                    Me.dgv.Rows.Remove(dgvr)
+                    DirectCast(dgvr.DataBoundItem, DataRowView).Delete()
                     dgvr.Dispose()
                 End If
 

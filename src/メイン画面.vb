@@ -31,13 +31,10 @@ Public Class メイン画面
     End Sub
 
     ''' <summary>
-    ''' 入力中の行を確定してから画面をダイアログで開く。開けない画面はメッセージを出す。
+    ''' 画面をダイアログで開く。開けない画面（接続が選ばれていない等）はメッセージを出す。
     ''' </summary>
     Private Sub 画面表示(ByVal 作成 As Func(Of Form))
         Try
-            Me.dgv.EndEdit()
-            Me.BindingContext(Me.dgv.DataSource).EndCurrentEdit()
-            Me.dgv_CurrentCellChanged(Me.dgv, EventArgs.Empty)
             Using 画面 = 作成()
                 画面.ShowDialog(Me)
             End Using
