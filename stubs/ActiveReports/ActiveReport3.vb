@@ -49,7 +49,7 @@ Namespace DataDynamics.ActiveReports
             Dim y As Single = margin
 
             For Each sec As Section In _sections
-                If sec Is Nothing OrElse Not sec.Visible Then Continue For
+                If sec Is Nothing Then Continue For
 
                 ' 残りに収まらなければ新しいページ (ページ先頭なら改ページしない)
                 If y + sec.Height > pageHeight - margin AndAlso y > margin Then

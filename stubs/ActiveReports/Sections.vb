@@ -9,7 +9,6 @@ Namespace DataDynamics.ActiveReports
 
         Public Property Name As String
         Public Property Height As Single
-        Public Property Visible As Boolean = True
 
         Public ReadOnly Property Controls() As ControlCollection
             Get
