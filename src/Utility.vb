@@ -104,6 +104,17 @@ Public Class Utility
         Return GetInstance(Type.GetType(typeName), args)
     End Function
 
+    ''' <summary>
+    ''' 表に新しい行（列の既定値入り）を追加し、グリッドのその行の先頭セルで入力を始める
+    ''' </summary>
+    Public Shared Sub AddGridRow(ByVal dgv As DataGridView, ByVal table As DataTable)
+        Dim row As DataRow = table.NewRow()
+        table.Rows.Add(row)
+        dgv.Focus()
+        dgv.CurrentCell = dgv.Rows.Cast(Of DataGridViewRow)().First(Function(r) DirectCast(r.DataBoundItem, DataRowView).Row Is row).Cells(0)
+        dgv.BeginEdit(True)
+    End Sub
+
     Public Shared Sub DeleteOrderShortcut()
         Dim programsDir As String = _
             Environment.GetFolderPath(Environment.SpecialFolder.Programs)

@@ -101,6 +101,7 @@ Partial Class 版情報保守画面
         '
         'dgv
         '
+        Me.dgv.AllowUserToAddRows = False
         Me.dgv.AllowUserToResizeRows = False
         Me.dgv.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgv.BorderStyle = System.Windows.Forms.BorderStyle.None

@@ -16,7 +16,7 @@ Public Class 版情報保守画面
             ' Only rows for the chosen connection are shown. For example, ID 3 gives the filter
             ' "パス保守ID='3'".
             dgv.DataSource = New DataView(Data.ds.t_版情報保守, String.Format("{0}='{1}'", Data.ds.t_版情報保守.パス保守IDColumn.ColumnName, パス保守ID.Value), Nothing, DataViewRowState.CurrentRows)
-            ' New rows take this ID by default, so rows added in the grid stay inside the filtered
+            ' New rows take this ID by default, so rows added by 新規 stay inside the filtered
             ' view.
             Data.ds.t_版情報保守.パス保守IDColumn.DefaultValue = パス保守ID.Value
 
@@ -28,15 +28,13 @@ Public Class 版情報保守画面
     End Sub
 
     Private Sub 新規ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規ボタン.Click
-        dgv.Focus()
-        ' Moving to the new-row line starts entry of a new row.
-        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0)
+        Utility.AddGridRow(dgv, Data.ds.t_版情報保守)
     End Sub
 
     Private Sub 削除ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ボタン.Click
-        Dim selectedRowIndex = dgv.SelectedCells(0).RowIndex
-        ' The new-row line is not a real row, so it is never removed.
-        If selectedRowIndex < dgv.NewRowIndex Then
+        ' With no row in the grid there is nothing to delete.
+        If dgv.SelectedCells.Count > 0 Then
+            Dim selectedRowIndex = dgv.SelectedCells(0).RowIndex
             DirectCast(dgv.Rows(selectedRowIndex).DataBoundItem, DataRowView).Delete()
         End If
     End Sub

@@ -99,6 +99,7 @@ Partial Class 除外識別保守画面
         '
         'dgv
         '
+        Me.dgv.AllowUserToAddRows = False
         Me.dgv.AllowUserToResizeRows = False
         Me.dgv.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgv.BorderStyle = System.Windows.Forms.BorderStyle.None

@@ -25,8 +25,8 @@ Public Class 除外識別保守画面
                                                   パス保守ID.Value), Nothing, _
                                                   DataViewRowState.CurrentRows)
 
-            ' Rows added through the grid take the chosen connection's ID, so they stay inside the
-            ' filtered view below.
+            ' Rows added by 新規 take the chosen connection's ID, so they stay inside the filtered
+            ' view above.
             Data.ds.t_除外識別保守.パス保守IDColumn.DefaultValue = パス保守ID.Value
         Else
             ' The window cannot open without a chosen connection.
@@ -37,16 +37,14 @@ Public Class 除外識別保守画面
     End Sub
 
     Private Sub 新規ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規ボタン.Click
-        dgv.Focus()
-        dgv.CurrentCell = dgv.Rows(dgv.NewRowIndex).Cells(0)
+        Utility.AddGridRow(dgv, Data.ds.t_除外識別保守)
 
     End Sub
 
     Private Sub 削除ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ボタン.Click
-        Dim rowIndex = dgv.SelectedCells(0).RowIndex
-        ' The trailing new-row placeholder cannot be removed, so it and anything after it are left
-        ' alone.
-        If rowIndex < dgv.NewRowIndex Then
+        ' With no row in the grid there is nothing to delete.
+        If dgv.SelectedCells.Count > 0 Then
+            Dim rowIndex = dgv.SelectedCells(0).RowIndex
             DirectCast(dgv.Rows(rowIndex).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
@@ -61,9 +59,8 @@ Public Class 除外識別保守画面
 
         dgv.BeginEdit(False)
 
-        ' Walk backwards so removing a blank row leaves the indexes still to visit unchanged. The
-        ' new-row placeholder at NewRowIndex is never visited.
-        For index = dgv.NewRowIndex - 1 To 0 Step -1
+        ' Walk backwards so removing a blank row leaves the indexes still to visit unchanged.
+        For index = dgv.Rows.Count - 1 To 0 Step -1
 
             Dim line = dgv.Rows(index)
 

@@ -17,8 +17,8 @@ Public Class マスタ識別保守画面
                 ds.t_マスタ識別保守, _
                 String.Format("{0}='{1}'", ds.t_マスタ識別保守.パス保守IDColumn.ColumnName, パス保守ID.Value), _
                 Nothing, DataViewRowState.CurrentRows)
-            ' Rows added through the grid take the selected ID by default, which keeps them inside
-            ' the filtered view.
+            ' Rows added by 新規 take the selected ID by default, which keeps them inside the
+            ' filtered view.
             ds.t_マスタ識別保守.パス保守IDColumn.DefaultValue = パス保守ID.Value
         Else
             Throw New ApplicationException("ＤＢ接続を選択してください")
@@ -26,14 +26,13 @@ Public Class マスタ識別保守画面
     End Sub
 
     Private Sub 新規ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規ボタン.Click
-        Me.dgv.Focus()
-        Me.dgv.CurrentCell = Me.dgv.Rows(Me.dgv.NewRowIndex).Cells(0)
+        Utility.AddGridRow(Me.dgv, ds.t_マスタ識別保守)
     End Sub
 
     Private Sub 削除ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ボタン.Click
-        Dim rowIdx = Me.dgv.SelectedCells(0).RowIndex
-        ' The new-row placeholder sits at NewRowIndex and cannot be removed.
-        If (rowIdx < dgv.NewRowIndex) Then
+        ' With no row in the grid there is nothing to delete.
+        If (Me.dgv.SelectedCells.Count > 0) Then
+            Dim rowIdx = Me.dgv.SelectedCells(0).RowIndex
             DirectCast(Me.dgv.Rows(rowIdx).DataBoundItem, DataRowView).Delete()
         End If
     End Sub
@@ -48,7 +47,7 @@ Public Class マスタ識別保守画面
 
             ' Goes backwards so removing rows with a blank identifier does not shift rows still to
             ' be visited.
-            For i = (Me.dgv.NewRowIndex - 1) To 0 Step -1
+            For i = (Me.dgv.Rows.Count - 1) To 0 Step -1
                 Dim dgvr = dgv.Rows(i)
                 If (String.IsNullOrEmpty(Convert.ToString(dgvr.Cells(マスタ識別文字カラム.Name).Value).Trim())) Then
                     DirectCast(dgvr.DataBoundItem, DataRowView).Delete()

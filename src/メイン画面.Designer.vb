@@ -23,6 +23,8 @@ Partial Class メイン画面
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel
         Me.Panel2 = New System.Windows.Forms.Panel
         Me.終了ボタン = New System.Windows.Forms.Button
+        Me.新規ボタン = New System.Windows.Forms.Button
+        Me.削除ボタン = New System.Windows.Forms.Button
         Me.除外識別保守ボタン = New System.Windows.Forms.Button
         Me.マスタ識別保守ボタン = New System.Windows.Forms.Button
         Me.版情報保守ボタン = New System.Windows.Forms.Button
@@ -49,13 +51,15 @@ Partial Class メイン画面
         Me.TableLayoutPanel1.RowCount = 2
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 42.0!))
-        Me.TableLayoutPanel1.Size = New System.Drawing.Size(830, 300)
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(1022, 300)
         Me.TableLayoutPanel1.TabIndex = 0
         '
         'Panel2
         '
         Me.Panel2.BackColor = System.Drawing.Color.Blue
         Me.Panel2.Controls.Add(Me.終了ボタン)
+        Me.Panel2.Controls.Add(Me.新規ボタン)
+        Me.Panel2.Controls.Add(Me.削除ボタン)
         Me.Panel2.Controls.Add(Me.除外識別保守ボタン)
         Me.Panel2.Controls.Add(Me.マスタ識別保守ボタン)
         Me.Panel2.Controls.Add(Me.版情報保守ボタン)
@@ -66,7 +70,7 @@ Partial Class メイン画面
         Me.Panel2.Location = New System.Drawing.Point(0, 258)
         Me.Panel2.Margin = New System.Windows.Forms.Padding(0)
         Me.Panel2.Name = "Panel2"
-        Me.Panel2.Size = New System.Drawing.Size(830, 42)
+        Me.Panel2.Size = New System.Drawing.Size(1022, 42)
         Me.Panel2.TabIndex = 1
         '
         '終了ボタン
@@ -75,21 +79,44 @@ Partial Class メイン画面
         Me.終了ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.終了ボタン.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.終了ボタン.ForeColor = System.Drawing.Color.Red
-        Me.終了ボタン.Location = New System.Drawing.Point(737, 3)
+        Me.終了ボタン.Location = New System.Drawing.Point(929, 3)
         Me.終了ボタン.Name = "終了ボタン"
         Me.終了ボタン.Size = New System.Drawing.Size(90, 34)
-        Me.終了ボタン.TabIndex = 6
+        Me.終了ボタン.TabIndex = 8
         Me.終了ボタン.Text = "閉じる"
         Me.終了ボタン.UseVisualStyleBackColor = False
+        '
+        '新規ボタン
+        '
+        Me.新規ボタン.BackColor = System.Drawing.SystemColors.Control
+        Me.新規ボタン.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.新規ボタン.Location = New System.Drawing.Point(3, 3)
+        Me.新規ボタン.Name = "新規ボタン"
+        Me.新規ボタン.Size = New System.Drawing.Size(90, 34)
+        Me.新規ボタン.TabIndex = 0
+        Me.新規ボタン.Text = "新規"
+        Me.新規ボタン.UseVisualStyleBackColor = False
+        '
+        '削除ボタン
+        '
+        Me.削除ボタン.BackColor = System.Drawing.SystemColors.Control
+        Me.削除ボタン.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.削除ボタン.ForeColor = System.Drawing.Color.Red
+        Me.削除ボタン.Location = New System.Drawing.Point(99, 3)
+        Me.削除ボタン.Name = "削除ボタン"
+        Me.削除ボタン.Size = New System.Drawing.Size(90, 34)
+        Me.削除ボタン.TabIndex = 1
+        Me.削除ボタン.Text = "削除"
+        Me.削除ボタン.UseVisualStyleBackColor = False
         '
         '除外識別保守ボタン
         '
         Me.除外識別保守ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.除外識別保守ボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.除外識別保守ボタン.Location = New System.Drawing.Point(3, 3)
+        Me.除外識別保守ボタン.Location = New System.Drawing.Point(195, 3)
         Me.除外識別保守ボタン.Name = "除外識別保守ボタン"
         Me.除外識別保守ボタン.Size = New System.Drawing.Size(110, 34)
-        Me.除外識別保守ボタン.TabIndex = 0
+        Me.除外識別保守ボタン.TabIndex = 2
         Me.除外識別保守ボタン.Text = "除外識別保守"
         Me.除外識別保守ボタン.UseVisualStyleBackColor = False
         '
@@ -97,10 +124,10 @@ Partial Class メイン画面
         '
         Me.マスタ識別保守ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.マスタ識別保守ボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.マスタ識別保守ボタン.Location = New System.Drawing.Point(119, 3)
+        Me.マスタ識別保守ボタン.Location = New System.Drawing.Point(311, 3)
         Me.マスタ識別保守ボタン.Name = "マスタ識別保守ボタン"
         Me.マスタ識別保守ボタン.Size = New System.Drawing.Size(126, 34)
-        Me.マスタ識別保守ボタン.TabIndex = 1
+        Me.マスタ識別保守ボタン.TabIndex = 3
         Me.マスタ識別保守ボタン.Text = "マスタ識別保守"
         Me.マスタ識別保守ボタン.UseVisualStyleBackColor = False
         '
@@ -108,10 +135,10 @@ Partial Class メイン画面
         '
         Me.版情報保守ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.版情報保守ボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.版情報保守ボタン.Location = New System.Drawing.Point(251, 3)
+        Me.版情報保守ボタン.Location = New System.Drawing.Point(443, 3)
         Me.版情報保守ボタン.Name = "版情報保守ボタン"
         Me.版情報保守ボタン.Size = New System.Drawing.Size(94, 34)
-        Me.版情報保守ボタン.TabIndex = 2
+        Me.版情報保守ボタン.TabIndex = 4
         Me.版情報保守ボタン.Text = "版情報保守"
         Me.版情報保守ボタン.UseVisualStyleBackColor = False
         '
@@ -119,10 +146,10 @@ Partial Class メイン画面
         '
         Me.テンプレート設定ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.テンプレート設定ボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.テンプレート設定ボタン.Location = New System.Drawing.Point(351, 3)
+        Me.テンプレート設定ボタン.Location = New System.Drawing.Point(543, 3)
         Me.テンプレート設定ボタン.Name = "テンプレート設定ボタン"
         Me.テンプレート設定ボタン.Size = New System.Drawing.Size(142, 34)
-        Me.テンプレート設定ボタン.TabIndex = 3
+        Me.テンプレート設定ボタン.TabIndex = 5
         Me.テンプレート設定ボタン.Text = "テンプレート設定"
         Me.テンプレート設定ボタン.UseVisualStyleBackColor = False
         '
@@ -130,10 +157,10 @@ Partial Class メイン画面
         '
         Me.プレビューボタン.BackColor = System.Drawing.SystemColors.Control
         Me.プレビューボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.プレビューボタン.Location = New System.Drawing.Point(499, 3)
+        Me.プレビューボタン.Location = New System.Drawing.Point(691, 3)
         Me.プレビューボタン.Name = "プレビューボタン"
         Me.プレビューボタン.Size = New System.Drawing.Size(94, 34)
-        Me.プレビューボタン.TabIndex = 4
+        Me.プレビューボタン.TabIndex = 6
         Me.プレビューボタン.Text = "プレビュー"
         Me.プレビューボタン.UseVisualStyleBackColor = False
         '
@@ -141,15 +168,16 @@ Partial Class メイン画面
         '
         Me.認証KEY登録ボタン.BackColor = System.Drawing.SystemColors.Control
         Me.認証KEY登録ボタン.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.認証KEY登録ボタン.Location = New System.Drawing.Point(599, 3)
+        Me.認証KEY登録ボタン.Location = New System.Drawing.Point(791, 3)
         Me.認証KEY登録ボタン.Name = "認証KEY登録ボタン"
         Me.認証KEY登録ボタン.Size = New System.Drawing.Size(110, 34)
-        Me.認証KEY登録ボタン.TabIndex = 5
+        Me.認証KEY登録ボタン.TabIndex = 7
         Me.認証KEY登録ボタン.Text = "認証KEY登録"
         Me.認証KEY登録ボタン.UseVisualStyleBackColor = False
         '
         'dgv
         '
+        Me.dgv.AllowUserToAddRows = False
         Me.dgv.AllowUserToResizeRows = False
         Me.dgv.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
         Me.dgv.BorderStyle = System.Windows.Forms.BorderStyle.None
@@ -173,7 +201,7 @@ Partial Class メイン画面
         Me.dgv.RowHeadersWidthSizeMode = System.Windows.Forms.DataGridViewRowHeadersWidthSizeMode.DisableResizing
         Me.dgv.RowTemplate.Height = 21
         Me.dgv.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.dgv.Size = New System.Drawing.Size(830, 258)
+        Me.dgv.Size = New System.Drawing.Size(1022, 258)
         Me.dgv.TabIndex = 0
         '
         '接続DBカラム
@@ -194,7 +222,7 @@ Partial Class メイン画面
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(830, 300)
+        Me.ClientSize = New System.Drawing.Size(1022, 300)
         Me.Controls.Add(Me.TableLayoutPanel1)
         Me.Name = "メイン画面"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
@@ -209,6 +237,8 @@ Partial Class メイン画面
     Friend WithEvents dgv As System.Windows.Forms.DataGridView
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
     Friend WithEvents 終了ボタン As System.Windows.Forms.Button
+    Friend WithEvents 新規ボタン As System.Windows.Forms.Button
+    Friend WithEvents 削除ボタン As System.Windows.Forms.Button
     Friend WithEvents 除外識別保守ボタン As System.Windows.Forms.Button
     Friend WithEvents マスタ識別保守ボタン As System.Windows.Forms.Button
     Friend WithEvents 版情報保守ボタン As System.Windows.Forms.Button

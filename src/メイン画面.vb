@@ -31,6 +31,25 @@ Public Class メイン画面
     End Sub
 
     ''' <summary>
+    ''' 接続を追加し、その接続DBの入力を始める
+    ''' </summary>
+    Private Sub 新規ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 新規ボタン.Click
+        Utility.AddGridRow(Me.dgv, Data.ds.t_パス保守)
+    End Sub
+
+    ''' <summary>
+    ''' 選択行の接続を削除する（その接続の行も一緒に消える）
+    ''' </summary>
+    Private Sub 削除ボタン_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 削除ボタン.Click
+        If Me.dgv.CurrentRow IsNot Nothing Then
+            DirectCast(Me.dgv.CurrentRow.DataBoundItem, DataRowView).Delete()
+            ' Mono raises CurrentCellChanged while the row is still being removed, so the chosen
+            ' connection is taken again from the row that is now current.
+            Me.dgv_CurrentCellChanged(Me.dgv, EventArgs.Empty)
+        End If
+    End Sub
+
+    ''' <summary>
     ''' 画面をダイアログで開く。開けない画面（接続が選ばれていない等）はメッセージを出す。
     ''' </summary>
     Private Sub 画面表示(ByVal 作成 As Func(Of Form))

@@ -19,19 +19,21 @@ Partial Class 日付選択画面
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.MonthCalendar1 = New System.Windows.Forms.MonthCalendar
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.キャンセルボタン = New System.Windows.Forms.Button
         Me.OKボタン = New System.Windows.Forms.Button
         Me.Panel1.SuspendLayout()
         Me.SuspendLayout()
         '
-        'MonthCalendar1
+        'DateTimePicker1
         '
-        Me.MonthCalendar1.Location = New System.Drawing.Point(18, 9)
-        Me.MonthCalendar1.MaxSelectionCount = 1
-        Me.MonthCalendar1.Name = "MonthCalendar1"
-        Me.MonthCalendar1.TabIndex = 0
+        Me.DateTimePicker1.Font = New System.Drawing.Font("MS UI Gothic", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.DateTimePicker1.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.DateTimePicker1.Location = New System.Drawing.Point(18, 12)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(228, 26)
+        Me.DateTimePicker1.TabIndex = 0
         '
         'Panel1
         '
@@ -39,7 +41,7 @@ Partial Class 日付選択画面
         Me.Panel1.Controls.Add(Me.キャンセルボタン)
         Me.Panel1.Controls.Add(Me.OKボタン)
         Me.Panel1.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.Panel1.Location = New System.Drawing.Point(0, 180)
+        Me.Panel1.Location = New System.Drawing.Point(0, 50)
         Me.Panel1.Margin = New System.Windows.Forms.Padding(0)
         Me.Panel1.Name = "Panel1"
         Me.Panel1.Size = New System.Drawing.Size(264, 42)
@@ -76,9 +78,9 @@ Partial Class 日付選択画面
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.キャンセルボタン
-        Me.ClientSize = New System.Drawing.Size(264, 222)
+        Me.ClientSize = New System.Drawing.Size(264, 92)
         Me.Controls.Add(Me.Panel1)
-        Me.Controls.Add(Me.MonthCalendar1)
+        Me.Controls.Add(Me.DateTimePicker1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False
         Me.MinimizeBox = False
@@ -90,7 +92,7 @@ Partial Class 日付選択画面
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents MonthCalendar1 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents OKボタン As System.Windows.Forms.Button
     Friend WithEvents キャンセルボタン As System.Windows.Forms.Button

@@ -8,8 +8,9 @@ Public Class 日付選択画面
         Me.InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
+        ' 初期値が無ければ今日から選ぶ
         If 初期値.HasValue Then
-            Me.MonthCalendar1.SetDate(初期値.Value)
+            Me.DateTimePicker1.Value = 初期値.Value
         End If
     End Sub
 
@@ -19,7 +20,7 @@ Public Class 日付選択画面
     Public ReadOnly Property Value() As DateTime?
         Get
             If Me.DialogResult = DialogResult.OK Then
-                Return Me.MonthCalendar1.SelectionStart.Date
+                Return Me.DateTimePicker1.Value.Date
             End If
             Return Nothing
         End Get

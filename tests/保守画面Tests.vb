@@ -12,11 +12,13 @@ Public Class 保守画面Tests
         Using 画面 As New 除外識別保守画面()
             画面.Show()
             Assert.Equal(New Object() {"a_"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
-            ' 新規で入力した行は、選んだ接続の行になる
+            ' 新規は選んだ接続の行を足し、その行の先頭セルで入力が始まる
             画面.新規ボタン.PerformClick()
-            画面.dgv.CurrentCell.Value = "n_"
+            Assert.True(画面.dgv.IsCurrentCellInEditMode)
+            画面.dgv.EditingControl.Text = "n_"
             画面.dgv.EndEdit()
             画面.BindingContext(画面.dgv.DataSource).EndCurrentEdit()
+            Assert.Equal(New Object() {"a_", "n_"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
             Assert.Equal(a("ID"), ds.t_除外識別保守.Select("仕様書除外識別文字='n_'").Single()("パス保守ID"))
         End Using
     End Sub
@@ -61,6 +63,8 @@ Public Class 保守画面Tests
             画面.dgv.CurrentCell = 画面.dgv.Rows(0).Cells(0)
             画面.削除ボタン.PerformClick()
             Assert.Empty(表示行(画面.dgv, 画面.マスタ識別文字カラム))
+            ' 行が無ければ削除は何もしない
+            画面.削除ボタン.PerformClick()
         End Using
     End Sub
 
@@ -83,17 +87,26 @@ Public Class 保守画面Tests
             Assert.False(文字.ParsingApplied)
 
             Dim click As New DataGridViewCellEventArgs(画面.作成日カラム.Index, 0)
-            ' キャンセルでは変わらない
-            Dim 選択 = モーダル応答(Sub() イベント発生(画面.dgv, "OnCellClick", click), Sub(f) DirectCast(f, 日付選択画面).キャンセルボタン.PerformClick())
-            Assert.Equal(New DateTime(2026, 4, 1), DirectCast(選択, 日付選択画面).MonthCalendar1.SelectionStart)
+            ' 日付選択画面は今の作成日から始まり、キャンセルでは変わらない
+            Dim 選択 = DirectCast(モーダル応答(Sub() イベント発生(画面.dgv, "OnCellClick", click), Sub(f) DirectCast(f, 日付選択画面).キャンセルボタン.PerformClick()), 日付選択画面)
+            Assert.Equal(New DateTime(2026, 4, 1), 選択.DateTimePicker1.Value)
+            Assert.Null(選択.Value)
             Assert.Equal(New DateTime(2026, 4, 1), 画面.dgv(画面.作成日カラム.Index, 0).Value)
 
             モーダル応答(Sub() イベント発生(画面.dgv, "OnCellClick", click),
                    Sub(f)
-                       DirectCast(f, 日付選択画面).MonthCalendar1.SetDate(New DateTime(2026, 12, 24))
+                       DirectCast(f, 日付選択画面).DateTimePicker1.Value = New DateTime(2026, 12, 24)
                        DirectCast(f, 日付選択画面).OKボタン.PerformClick()
                    End Sub)
             Assert.Equal(New DateTime(2026, 12, 24), 画面.dgv(画面.作成日カラム.Index, 0).Value)
+
+            ' 新規の行は作成日が無く、日付選択画面は今日から始まる。その行を削除で消す
+            画面.新規ボタン.PerformClick()
+            Assert.Equal(2, ds.t_版情報保守.Select("パス保守ID=" & a("ID").ToString()).Length)
+            選択 = DirectCast(モーダル応答(Sub() イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.作成日カラム.Index, 1)), Sub(f) f.Close()), 日付選択画面)
+            Assert.Equal(DateTime.Today, 選択.DateTimePicker1.Value.Date)
+            画面.削除ボタン.PerformClick()
+            Assert.Equal(New Object() {1}, 表示行(画面.dgv, 画面.NO))
         End Using
     End Sub
 End Class

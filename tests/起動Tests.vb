@@ -53,8 +53,8 @@ Public Class 起動Tests
         ds.t_除外識別保守.Addt_除外識別保守Row("b_", True, b)
         Using 画面 As New メイン画面()
             画面.Show()
-            ' 新規行では接続が選ばれていないので、画面は開かずメッセージが出る
-            画面.dgv.CurrentCell = 画面.dgv.Rows(画面.dgv.NewRowIndex).Cells(0)
+            ' 行を選んでいなければ接続が選ばれていないので、画面は開かずメッセージが出る
+            画面.dgv.CurrentCell = Nothing
             Assert.Equal("ＤＢ接続を選択して下さい。", メッセージ(Sub() 画面.除外識別保守ボタン.PerformClick()))
             Assert.True(画面.Visible)
 
@@ -66,6 +66,14 @@ Public Class 起動Tests
                                     f.Close()
                                 End Sub)
             Assert.IsType(Of 除外識別保守画面)(開いた)
+
+            ' 新規で足した接続が選ばれ、削除するとその接続の行ごと消えて選択は今の行に移る
+            画面.新規ボタン.PerformClick()
+            Assert.Equal(CInt(ds.t_パス保守(2)("ID")), Data.SelectedConnectionID)
+            画面.dgv.CurrentCell = 画面.dgv.Rows(1).Cells(0)
+            画面.削除ボタン.PerformClick()
+            Assert.Empty(ds.t_除外識別保守.Select("仕様書除外識別文字='b_'"))
+            Assert.Equal(CInt(DirectCast(画面.dgv.CurrentRow.DataBoundItem, DataRowView)("ID")), Data.SelectedConnectionID)
 
             Dim ボタン As New Dictionary(Of Button, Type) From {
                 {画面.マスタ識別保守ボタン, GetType(マスタ識別保守画面)}, {画面.版情報保守ボタン, GetType(版情報保守画面)},
