@@ -43,26 +43,28 @@ Public MustInherit Class SettingConverter
                 Next
                 For i As Integer = 0 To currDs.t_パス保守.Rows.Count - 1
                     Dim currRow = currDs.t_パス保守(i)
-                    For Each prevRow As DataRow In prevTEnableString.Rows
+                    ' この接続の子行だけを移す（旧の子行は旧の接続IDを持つ）
+                    Dim 旧接続 = String.Format("{0}='{1}'", currDs.t_除外識別保守.パス保守IDColumn.ColumnName, prevTPath.Rows(i)(currDs.t_パス保守.IDColumn.ColumnName))
+                    For Each prevRow As DataRow In prevTEnableString.Select(旧接続)
                         Dim 除外識別文字 = GetColumnData(Of String)(prevRow, Data.ds.t_除外識別保守.仕様書除外識別文字Column)
                         Dim 有効_除外識別保守 = GetColumnData(Of Boolean)(prevRow, Data.ds.t_除外識別保守.有効Column)
                         currDs.t_除外識別保守.Addt_除外識別保守Row(除外識別文字, 有効_除外識別保守, currRow)
                     Next
 
-                    For Each prevRow As DataRow In prevTMaster.Rows
+                    For Each prevRow As DataRow In prevTMaster.Select(旧接続)
                         Dim マスタ識別文字 = GetColumnData(Of String)(prevRow, Data.ds.t_マスタ識別保守.マスタ識別文字Column)
                         Dim 有効_マスタ識別保守 = GetColumnData(Of Boolean)(prevRow, Data.ds.t_マスタ識別保守.有効Column)
                         currDs.t_マスタ識別保守.Addt_マスタ識別保守Row(マスタ識別文字, 有効_マスタ識別保守, currRow)
                     Next
 
-                    For Each prevRow As DataRow In prevTSystem.Rows
+                    For Each prevRow As DataRow In prevTSystem.Select(旧接続)
                         Dim ユーザー名 = GetColumnData(Of String)(prevRow, Data.ds.t_システム名保守.ユーザー名Column)
                         Dim 業務名 = GetColumnData(Of String)(prevRow, Data.ds.t_システム名保守.業務名Column)
                         Dim 有効_システム名保守 = GetColumnData(Of Boolean)(prevRow, Data.ds.t_システム名保守.有効Column)
                         currDs.t_システム名保守.Addt_システム名保守Row(ユーザー名, 業務名, 有効_システム名保守, currRow)
                     Next
 
-                    For Each prevRow As DataRow In prevTVersion.Rows
+                    For Each prevRow As DataRow In prevTVersion.Select(旧接続)
                         Dim NO = GetColumnData(Of Int32)(prevRow, Data.ds.t_版情報保守.NOColumn)
                         Dim 版 = GetColumnData(Of String)(prevRow, Data.ds.t_版情報保守.版Column)
                         Dim 作成日 = GetColumnData(Of DateTime)(prevRow, Data.ds.t_版情報保守.作成日Column)

@@ -71,9 +71,7 @@ Public Class 除外識別保守画面
 
                 line.Dispose()
 
-            End If
-
-            If index = e.RowIndex Then
+            ElseIf index = e.RowIndex Then
 
                 dgv(有効カラム.Name, index).Value = _
                     Not Convert.ToBoolean(dgv(有効カラム.Name, index).Value)

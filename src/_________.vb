@@ -52,9 +52,7 @@ Public Class マスタ識別保守画面
                 If (String.IsNullOrEmpty(Convert.ToString(dgvr.Cells(マスタ識別文字カラム.Name).Value).Trim())) Then
                     DirectCast(dgvr.DataBoundItem, DataRowView).Delete()
                     dgvr.Dispose()
-                End If
-
-                If (i = e.RowIndex) Then
+                ElseIf (i = e.RowIndex) Then
                     Me.dgv(有効カラム.Name, i).Value = Not Convert.ToBoolean(Me.dgv(有効カラム.Name, i).Value)
                 End If
             Next

@@ -36,10 +36,16 @@ Public Class 保守画面Tests
             イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 2))
             Assert.Equal(New Object() {"x1", "x2"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
             Assert.Equal(New Object() {False, True}, 表示行(画面.dgv, 画面.有効カラム))
+            ' 押した行が空なら、その行が消えるだけで次の行は反転しない
+            ds.t_除外識別保守.Addt_除外識別保守Row("", False, a)
+            ds.t_除外識別保守.Addt_除外識別保守Row("x3", False, a)
+            イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 2))
+            Assert.Equal(New Object() {"x1", "x2", "x3"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
+            Assert.Equal(New Object() {False, True, False}, 表示行(画面.dgv, 画面.有効カラム))
 
             画面.dgv.CurrentCell = 画面.dgv.Rows(0).Cells(0)
             画面.削除ボタン.PerformClick()
-            Assert.Equal(New Object() {"x2"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
+            Assert.Equal(New Object() {"x2", "x3"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
         End Using
     End Sub
 
@@ -58,6 +64,11 @@ Public Class 保守画面Tests
             画面.Show()
             Assert.Equal(New Object() {"m_", ""}, 表示行(画面.dgv, 画面.マスタ識別文字カラム))
             イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 0))
+            Assert.Equal(New Object() {"m_"}, 表示行(画面.dgv, 画面.マスタ識別文字カラム))
+            Assert.Equal(New Object() {False}, 表示行(画面.dgv, 画面.有効カラム))
+            ' 最後の空の行を押すと、その行が消えるだけで落ちない
+            ds.t_マスタ識別保守.Addt_マスタ識別保守Row("", True, a)
+            イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 1))
             Assert.Equal(New Object() {"m_"}, 表示行(画面.dgv, 画面.マスタ識別文字カラム))
             Assert.Equal(New Object() {False}, 表示行(画面.dgv, 画面.有効カラム))
             画面.dgv.CurrentCell = 画面.dgv.Rows(0).Cells(0)
