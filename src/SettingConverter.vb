@@ -79,9 +79,8 @@ Public MustInherit Class SettingConverter
     Protected MustOverride Sub UpgradeSettings()
 
     Public Shared Sub Upgrade()
-        Dim t = Utility.GetVersion().ToString
         Dim converter As SettingConverter = Nothing
-        Select Case t
+        Select Case Utility.GetVersion().ToString()
             Case "1.0.0.2"
                 converter = New SettingConverter_1002
             Case Else
@@ -104,8 +103,7 @@ Public MustInherit Class SettingConverter
     Protected Sub CopySetting(Of T)(ByRef current As T, prevObj As Object)
         If prevObj IsNot Nothing Then
             If TypeOf prevObj Is T Then
-                Dim prev = CType(prevObj, T)
-                current = prev
+                current = CType(prevObj, T)
             End If
         End If
     End Sub

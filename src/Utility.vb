@@ -9,11 +9,8 @@ Public Class Utility
         ' Centres the content in the bounds. For example, X=100, width 800 and content width
         ' 200 give 100 + 300 = 400. Odd gaps round to even, so 300.5 becomes 300. Content
         ' larger than the bounds gives a point before the bounds' origin.
-        Dim location As Point = _
-                New Point(Convert.ToInt32(boundRect.X + (boundRect.Width - contentRect.Width) / 2), _
-                      Convert.ToInt32(boundRect.Y + (boundRect.Height - contentRect.Height) / 2))
-
-        Return location
+        Return New Point(Convert.ToInt32(boundRect.X + (boundRect.Width - contentRect.Width) / 2), _
+                         Convert.ToInt32(boundRect.Y + (boundRect.Height - contentRect.Height) / 2))
     End Function
     ''' <summary>
     ''' 文字列（数字）をint型へ変換を試みる。（変換不可の場合、Falseを返す）
@@ -65,11 +62,9 @@ Public Class Utility
             If (showStackTrace) Then
                 message = _
                     String.Format("{0}{1}{1}{2}", _
-                                  e.Message, Environment.NewLine, e.StackTrace.ToString())
+                                  e.Message, Environment.NewLine, e.StackTrace)
             Else
-                message = _
-                    String.Format("{0}", _
-                                  e.Message)
+                message = e.Message
             End If
             MessageBox.Show(message, DEBUG_MESSAGE_TITLE)
         End If
@@ -87,11 +82,7 @@ Public Class Utility
         End If
     End Sub
     Public Shared Function GetVersion() As Version
-        Dim assembly As Reflection.Assembly = _
-            Reflection.Assembly.GetExecutingAssembly()
-        Dim version As Version = _
-            assembly.GetName().Version
-        Return version
+        Return Reflection.Assembly.GetExecutingAssembly().GetName().Version
     End Function
 
     Public Overloads Shared Function GetInstance(t As Type, args As Object()) As Object

@@ -59,12 +59,11 @@ Public Class 版情報保守画面
                 初期値 = DirectCast(val, Nullable(Of DateTime))
             End If
 
-            Using div = New 日付選択画面(初期値)
-                If div.ShowDialog() = DialogResult.OK Then
-                    Dim val2 = div.Value
+            Using 選択画面 = New 日付選択画面(初期値)
+                If 選択画面.ShowDialog() = DialogResult.OK Then
                     ' On cancel or no date, the cell is left unchanged.
-                    If val2.HasValue Then
-                        DirectCast(dgv.Item(e.ColumnIndex, e.RowIndex), DataGridViewButtonCell).Value = div.Value.Value
+                    If 選択画面.Value.HasValue Then
+                        dgv.Item(e.ColumnIndex, e.RowIndex).Value = 選択画面.Value.Value
                     End If
                 End If
             End Using

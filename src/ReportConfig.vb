@@ -78,15 +78,12 @@ Public Class ReportConfig
             My.Settings.目次テンプレート名 = "目次１（横）"
         End If
 
-        Dim assm As Assembly = Assembly.GetExecutingAssembly()
-        Dim types() As Type = assm.GetTypes()
-        Dim listFront As New List(Of System.Collections.Generic.KeyValuePair(Of String, Type))
-        Dim listIndex As New List(Of System.Collections.Generic.KeyValuePair(Of String, Type))
-        For Each foundType As Type In types
+        Dim listFront As New List(Of KeyValuePair(Of String, Type))
+        Dim listIndex As New List(Of KeyValuePair(Of String, Type))
+        For Each foundType As Type In Assembly.GetExecutingAssembly().GetTypes()
             ' False means only attributes declared directly on each type are read, so a subclass
             ' of a marked report is not listed despite Inherited:=True.
-            Dim customAttributes() As Object = foundType.GetCustomAttributes(False)
-            For Each customAttribute As Attribute In customAttributes
+            For Each customAttribute As Attribute In foundType.GetCustomAttributes(False)
                 If TypeOf customAttribute Is 表紙Attribute Then
                     ' Duplicate display names are all kept; nothing here checks uniqueness.
                     listFront.Add(New KeyValuePair(Of String, Type)(DirectCast(customAttribute, 表紙Attribute).DispName, foundType))
