@@ -50,6 +50,8 @@ Public Class マスタ識別保守画面
             For i = (Me.dgv.Rows.Count - 1) To 0 Step -1
                 Dim dgvr = dgv.Rows(i)
                 If (String.IsNullOrEmpty(Convert.ToString(dgvr.Cells(マスタ識別文字カラム.Name).Value).Trim())) Then
+                    ' The clicked cell leaves edit mode before its own row goes, so the grid moves off it.
+                    If (i = e.RowIndex) Then Me.dgv.EndEdit()
                     DirectCast(dgvr.DataBoundItem, DataRowView).Delete()
                     dgvr.Dispose()
                 ElseIf (i = e.RowIndex) Then

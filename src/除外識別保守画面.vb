@@ -67,6 +67,8 @@ Public Class 除外識別保守画面
             If String.IsNullOrEmpty(Convert.ToString(line.Cells(仕様書除外識別文字カラム.Name).Value).Trim) _
             Then
 
+                ' The clicked cell leaves edit mode before its own row goes, so the grid moves off it.
+                If index = e.RowIndex Then dgv.EndEdit()
                 DirectCast(line.DataBoundItem, DataRowView).Delete()
 
                 line.Dispose()

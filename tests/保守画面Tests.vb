@@ -42,6 +42,10 @@ Public Class 保守画面Tests
             イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 2))
             Assert.Equal(New Object() {"x1", "x2", "x3"}, 表示行(画面.dgv, 画面.仕様書除外識別文字カラム))
             Assert.Equal(New Object() {False, True, False}, 表示行(画面.dgv, 画面.有効カラム))
+            ' 編集中の有効のセルごと最後の空の行が消えても、次に別の行へ移れる
+            ds.t_除外識別保守.Addt_除外識別保守Row("", False, a)
+            画面.dgv.CurrentCell = 画面.dgv(画面.有効カラム.Index, 3)
+            イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 3))
 
             画面.dgv.CurrentCell = 画面.dgv.Rows(0).Cells(0)
             画面.削除ボタン.PerformClick()
@@ -66,8 +70,9 @@ Public Class 保守画面Tests
             イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 0))
             Assert.Equal(New Object() {"m_"}, 表示行(画面.dgv, 画面.マスタ識別文字カラム))
             Assert.Equal(New Object() {False}, 表示行(画面.dgv, 画面.有効カラム))
-            ' 最後の空の行を押すと、その行が消えるだけで落ちない
+            ' 最後の空の行の有効を押すと、その行が消えるだけで落ちず、次に別の行へ移れる
             ds.t_マスタ識別保守.Addt_マスタ識別保守Row("", True, a)
+            画面.dgv.CurrentCell = 画面.dgv(画面.有効カラム.Index, 1)
             イベント発生(画面.dgv, "OnCellClick", New DataGridViewCellEventArgs(画面.有効カラム.Index, 1))
             Assert.Equal(New Object() {"m_"}, 表示行(画面.dgv, 画面.マスタ識別文字カラム))
             Assert.Equal(New Object() {False}, 表示行(画面.dgv, 画面.有効カラム))
